@@ -99,18 +99,16 @@ Public Class Form1Tests
             End Sub))
     End Sub
 
-    ' Mono looks the address up on PATH first: a script under its name shows Process.Start got it.
-    <Fact> Sub Homepage_HandsAddressToProcessStart()
+    <Fact> Sub Homepage_HandsAddressToXdgOpen()
         Dim ordner = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "opener")).FullName
-        Dim programm = IO.Path.Combine(ordner, Form1.HomepageAddress.Replace("//", "/"))
-        Dim ziel = IO.Path.Combine(ordner, "geoeffnet")
+        Dim ziel = IO.Path.Combine(ordner, "adresse")
         IO.File.Delete(ziel)
-        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(programm))
-        IO.File.WriteAllText(programm, "#!/bin/sh" & vbLf & "touch " & ziel & vbLf)
-        Process.Start("chmod", "+x " & programm).WaitForExit()
+        IO.File.WriteAllText(ordner & "/xdg-open", "#!/bin/sh" & vbLf & "printf %s ""$1"" >" & ziel & ".t; mv " & ziel & ".t " & ziel & vbLf)
+        Process.Start("chmod", "+x " & ordner & "/xdg-open").WaitForExit()
         Environment.SetEnvironmentVariable("PATH", ordner & ":" & Environment.GetEnvironmentVariable("PATH"))
         Fenster.Homepage.PerformClick()
         Assert.True(Threading.SpinWait.SpinUntil(Function() IO.File.Exists(ziel), 5000))
+        Assert.Equal(Form1.HomepageAddress, IO.File.ReadAllText(ziel))
     End Sub
 
     <Fact> Sub Start_OpensForm1AndSavesSettingsOnShutdown()

@@ -41,7 +41,12 @@ Public Class Form1
     End Sub
 
     Private Sub Homepage_Click(sender As Object, e As EventArgs) Handles Homepage.Click
-        Process.Start(HomepageAddress)
+        OpenAddress(HomepageAddress)
+    End Sub
+
+    ' Mono's Process.Start(address) never reaches xdg-open, so Unix calls it directly.
+    Public Shared Sub OpenAddress(address As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", address) Else Process.Start(address)
     End Sub
 
     Private Sub About_Click(sender As Object, e As EventArgs) Handles About.Click

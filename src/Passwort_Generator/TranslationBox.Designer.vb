@@ -40,7 +40,7 @@ Partial Class TranslationBox
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Process.Start(LinkLabel1.Text)
+        Form1.OpenAddress(LinkLabel1.Text)
     End Sub
 
     Friend WithEvents Button1 As System.Windows.Forms.Button
